@@ -152,7 +152,7 @@ Partial Class Form1
         Me.Emplacement_4.Name = "Emplacement_4"
         Me.Emplacement_4.Size = New System.Drawing.Size(255, 170)
         Me.Emplacement_4.TabIndex = 10
-        Me.Emplacement_4.Text = "6"
+        Me.Emplacement_4.Text = "4"
         Me.Emplacement_4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Emplacement_5
@@ -180,7 +180,7 @@ Partial Class Form1
         Me.Emplacement_6.Name = "Emplacement_6"
         Me.Emplacement_6.Size = New System.Drawing.Size(255, 170)
         Me.Emplacement_6.TabIndex = 12
-        Me.Emplacement_6.Text = "4"
+        Me.Emplacement_6.Text = "6"
         Me.Emplacement_6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Button1

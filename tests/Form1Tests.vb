@@ -29,6 +29,7 @@ Public Class Form1Tests
             f.Show()
             Assert.Equal("RIASEC - Tri des cartes", f.Text)
             VerifierDisposition(f)
+            Assert.Equal("123456", String.Concat(f.Controls.OfType(Of TextBox)().OrderBy(Function(t) t.Left).Select(Function(t) t.Text)))
         End Using
     End Sub
 
