@@ -1,10 +1,19 @@
 ''' <summary>
-''' Drives Form1 as the program shows it, its controls found by name.
+''' Drives Form1 as the program shows it: controls found by name, events raised through their
+''' protected On... methods, as Windows Forms raises them for the user's mouse and keyboard.
 ''' </summary>
 Public Class Form1Tests
 
     Private Shared ReadOnly Cartes As String() = {"CarteRealiste_verso", "CarteInvestigateur_verso", "CarteArtiste_verso",
                                                   "CarteSocial_verso", "CarteEntreprenant_verso", "CarteConventionnel_verso"}
+
+    Private Shared Sub Raise(controle As Control, evenement As String, e As EventArgs)
+        controle.GetType().GetMethod("On" & evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(controle, {e})
+    End Sub
+
+    Private Shared Function Positions(f As Form) As Point()
+        Return Cartes.Select(Function(n) f.Controls(n).Location).ToArray()
+    End Function
 
     ''' <summary>"v" for each card showing its verso (the dark placeholder), "r" for its recto (white).</summary>
     Private Shared Function Faces(f As Form) As String
@@ -30,6 +39,54 @@ Public Class Form1Tests
             Assert.Equal("RIASEC - Tri des cartes", f.Text)
             VerifierDisposition(f)
             Assert.Equal("123456", String.Concat(f.Controls.OfType(Of TextBox)().OrderBy(Function(t) t.Left).Select(Function(t) t.Text)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChaqueCarteSuitLaSourisEntreAppuiEtRelachement()
+        Using f As New Form1()
+            f.Show()
+            For i = 0 To 5
+                Dim carte = f.Controls(Cartes(i))
+                Dim avant = Positions(f)
+                Dim prise As New Point(5 * i, 10)
+                Raise(carte, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, prise.X, prise.Y, 0))
+                Raise(carte, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, prise.X + 20, prise.Y + 15, 0))
+                Raise(carte, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, prise.X + 20, prise.Y + 15, 0))
+                Raise(carte, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 90, 90, 0))
+                avant(i) += New Size(20, 15)
+                Assert.Equal(avant, Positions(f))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaToucheRRetourneLesSixCartesSurPlace()
+        Using f As New Form1()
+            f.Show()
+            Dim bouton = f.Controls("Button1")
+            Assert.Same(bouton, f.ActiveControl)
+            Dim avant = Positions(f)
+            Raise(bouton, "KeyPress", New KeyPressEventArgs("r"c))
+            Assert.Equal("rrrrrr", Faces(f))
+            Raise(bouton, "KeyPress", New KeyPressEventArgs("R"c))
+            Assert.Equal("rrrrrr", Faces(f))
+            Raise(bouton, "KeyPress", New KeyPressEventArgs("r"c))
+            Assert.Equal("vvvvvv", Faces(f))
+            Assert.Equal(avant, Positions(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UneNouvelleLargeurRedimensionneEtReplaceTout()
+        Using f As New Form1()
+            f.Show()
+            Dim carte = f.Controls(Cartes(2))
+            Raise(carte, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+            Raise(carte, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 300, 150, 0))
+            Raise(carte, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 300, 150, 0))
+            f.Width = 700
+            VerifierDisposition(f)
         End Using
     End Sub
 
