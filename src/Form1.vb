@@ -275,9 +275,12 @@ Public Class Form1
 
     ''' <summary>
     ''' Toggles all six cards between recto and verso. The files are opened by name relative to the
-    ''' working directory, and Image.FromFile throws if one is missing or unreadable.
+    ''' working directory, and Image.FromFile throws if one is missing or unreadable. The images
+    ''' shown before are disposed once replaced, so that no flip or resize keeps them open.
     ''' </summary>
     Private Sub CarteRetourner()
+        Dim ImagesPrecedentes As Image() = {CarteRealiste_verso.Image, CarteInvestigateur_verso.Image, CarteArtiste_verso.Image,
+                                            CarteSocial_verso.Image, CarteEntreprenant_verso.Image, CarteConventionnel_verso.Image}
         If CarteVerso = True Then
             CarteRealiste_verso.Image = System.Drawing.Image.FromFile("Realiste_recto.jpg")
             CarteInvestigateur_verso.Image = System.Drawing.Image.FromFile("Investigateur_recto.jpg")
@@ -297,6 +300,9 @@ Public Class Form1
 
             CarteVerso = True
         End If
+        For Each ImagePrecedente In ImagesPrecedentes
+            ImagePrecedente?.Dispose()
+        Next
     End Sub
 
     ' REINITIALISER !

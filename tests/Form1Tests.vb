@@ -67,8 +67,11 @@ Public Class Form1Tests
             Dim bouton = f.Controls("Button1")
             Assert.Same(bouton, f.ActiveControl)
             Dim avant = Positions(f)
+            Dim versos = Cartes.Select(Function(n) CType(f.Controls(n), PictureBox).Image).ToArray()
             Raise(bouton, "KeyPress", New KeyPressEventArgs("r"c))
             Assert.Equal("rrrrrr", Faces(f))
+            ' The images replaced are released: a disposed image no longer gives its width.
+            Assert.All(versos, Sub(v) Assert.Throws(Of ArgumentException)(Function() v.Width))
             Raise(bouton, "KeyPress", New KeyPressEventArgs("R"c))
             Assert.Equal("rrrrrr", Faces(f))
             Raise(bouton, "KeyPress", New KeyPressEventArgs("r"c))
