@@ -48,7 +48,7 @@ Public Class Form1
     Private Sub CarteRealiste_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteRealiste_verso.MouseMove
         If DeplacerRealisteVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteRealiste_verso.Location = New Point(CType((CarteRealiste_verso.Location + e.Location - CarteRealisteVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteRealiste_verso.Location = CarteRealiste_verso.Location + e.Location - CarteRealisteVersoLocation 'get position of control and calculate current coordinates of control
             ' Repainting the whole form at once clears the area the card has just left.
             Me.Refresh()
         End If
@@ -70,7 +70,7 @@ Public Class Form1
     Private Sub CarteInvestigateur_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteInvestigateur_verso.MouseMove
         If DeplacerInvestigateurVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteInvestigateur_verso.Location = New Point(CType((CarteInvestigateur_verso.Location + e.Location - CarteInvestigateurVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteInvestigateur_verso.Location = CarteInvestigateur_verso.Location + e.Location - CarteInvestigateurVersoLocation 'get position of control and calculate current coordinates of control
             Me.Refresh()
         End If
     End Sub
@@ -91,7 +91,7 @@ Public Class Form1
     Private Sub CarteArtiste_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteArtiste_verso.MouseMove
         If DeplacerArtisteVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteArtiste_verso.Location = New Point(CType((CarteArtiste_verso.Location + e.Location - CarteArtisteVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteArtiste_verso.Location = CarteArtiste_verso.Location + e.Location - CarteArtisteVersoLocation 'get position of control and calculate current coordinates of control
             Me.Refresh()
         End If
     End Sub
@@ -112,7 +112,7 @@ Public Class Form1
     Private Sub CarteSocial_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteSocial_verso.MouseMove
         If DeplacerSocialVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteSocial_verso.Location = New Point(CType((CarteSocial_verso.Location + e.Location - CarteSocialVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteSocial_verso.Location = CarteSocial_verso.Location + e.Location - CarteSocialVersoLocation 'get position of control and calculate current coordinates of control
             Me.Refresh()
         End If
     End Sub
@@ -133,7 +133,7 @@ Public Class Form1
     Private Sub CarteEntreprenant_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteEntreprenant_verso.MouseMove
         If DeplacerEntreprenantVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteEntreprenant_verso.Location = New Point(CType((CarteEntreprenant_verso.Location + e.Location - CarteEntreprenantVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteEntreprenant_verso.Location = CarteEntreprenant_verso.Location + e.Location - CarteEntreprenantVersoLocation 'get position of control and calculate current coordinates of control
             Me.Refresh()
         End If
     End Sub
@@ -153,7 +153,7 @@ Public Class Form1
     Private Sub CarteConventionnel_verso_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CarteConventionnel_verso.MouseMove
         If DeplacerConventionnelVerso = True Then  'check if user wanna draw control
             'redraws the control
-            CarteConventionnel_verso.Location = New Point(CType((CarteConventionnel_verso.Location + e.Location - CarteConventionnelVersoLocation), Point)) 'get position of control and calculate current coordinates of control
+            CarteConventionnel_verso.Location = CarteConventionnel_verso.Location + e.Location - CarteConventionnelVersoLocation 'get position of control and calculate current coordinates of control
             Me.Refresh()
         End If
     End Sub
